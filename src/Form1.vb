@@ -47,6 +47,14 @@ Public Class Form1
 
             Me.Corn.Image = Nothing
             salva_immagine()
+            ' Controllo immagini identiche (Form10) al posto dell'anteprima, sulle immagini gia salvate
+            If Form3.CheckBox15.Checked = True And Form7.Visible = False Then
+                Timer1.Enabled = False
+                ridimenziona_controllo_immagini()
+                Form10.Visible = True
+                controlla_totcat()
+                Exit Sub
+            End If
             ' cambio dimensione form1
             Select Case Form3.ComboBox6.SelectedItem
 

@@ -24,8 +24,8 @@ Public Class Form10
         Dim Result As CompareResult = CompareResult.ciCompareOk
 
         If bmp1.Size <> bmp2.Size Then
-            Return (CompareResult.ciSizeMismatch)
             ttr = 0
+            Return (CompareResult.ciSizeMismatch)
             Exit Function
         End If
 
@@ -60,8 +60,19 @@ Public Class Form10
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' Elimina i file elencati, nominati come in Button1
+        For Each c In ListBox1.Items
+            IO.File.Delete(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & c & Form3.TextBox12.Text & estenz)
+        Next
+        ListBox1.Items.Clear()
+        tot_imm = 0
+        If lingua_menu = 0 Then
+            Label3.Text = "Immagini trovate : 0"
+        Else
+            Label3.Text = "Images found : 0"
+        End If
+        Button3.Enabled = False
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -96,16 +107,11 @@ Public Class Form10
         If contafile = 0 Then
             Exit Sub
         End If
-        If annulla = 2 Then
+        ' After a cancel or exit (annulla 1 or 2) a click resets tot_imm and starts the run.
+        If annulla > 0 Then
             c = 1
             tot_imm = 0
             annulla = 0
-        End If
-        ' After a cancel or exit (annulla = 1), the first click only sets annulla to 2. The next
-        ' click resets tot_imm and starts the run.
-        If annulla = 1 Then
-            annulla = 2
-            Exit Sub
         End If
         If Me.Visible = True Then
 
@@ -139,12 +145,11 @@ Public Class Form10
                 ProgressBar1.Value = c
             End If
 
-            ' A load or compare error jumps to aa with ttr still 0, so that file is counted and
-            ' listed like a mismatch.
+            ' A load or compare error jumps to aa with ttr still 0, so that file is not counted.
             On Error GoTo ee
             ' The file name is the folder, prefix, number and suffix plus extension, e.g. prefix
             ' "img", c = 3, no suffix, ".jpg" gives "img3.jpg".
-            imm2.Image = New Bitmap(direc_imm & "\" & Form3.TextBox11.Text & c & Form3.TextBox12.Text & estenz)
+            imm2.Image = New Bitmap(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & c & Form3.TextBox12.Text & estenz)
             ridimenziona_controllo_im_prev()
 
             Compare(imm2.Image, imm.Image)
@@ -157,7 +162,7 @@ ee:
             Resume aa
 aa:
 
-            If ttr = 1 Then
+            If ttr = 0 Then
                 If annulla = 1 Then
                     annulla = 2
                     Exit For

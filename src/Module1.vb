@@ -740,26 +740,26 @@ mostra_nd:
                 Select Case Form3.RadioButton9.Checked
 
                     Case True
-                        Form6.PictureBox1.Image.Save(direc_imm & "\" & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Bmp)
+                        Form6.PictureBox1.Image.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Bmp)
 
                 End Select
                 Select Case Form3.RadioButton4.Checked
 
                     Case True
 
-                        Form6.PictureBox1.Image.Save(direc_imm & "\" & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        Form6.PictureBox1.Image.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Jpeg)
 
                 End Select
                 Select Case Form3.RadioButton5.Checked
 
                     Case True
-                        Form6.PictureBox1.Image.Save(direc_imm & "\" & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Tiff)
+                        Form6.PictureBox1.Image.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Tiff)
 
                 End Select
                 Select Case Form3.RadioButton6.Checked
 
                     Case True
-                        Form6.PictureBox1.Image.Save(direc_imm & "\" & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Png)
+                        Form6.PictureBox1.Image.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Png)
 
                 End Select
 
@@ -843,19 +843,19 @@ sa_avviso:
                 conta_file()
                 Select Case Form3.RadioButton9.Checked
                     Case True
-                        img.Save(direc_imm & "\" & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Bmp)
+                        img.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Bmp)
                 End Select
                 Select Case Form3.RadioButton4.Checked
                     Case True
-                        img.Save(direc_imm & "\" & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        img.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Jpeg)
                 End Select
                 Select Case Form3.RadioButton5.Checked
                     Case True
-                        img.Save(direc_imm & "\" & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Tiff)
+                        img.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Tiff)
                 End Select
                 Select Case Form3.RadioButton6.Checked
                     Case True
-                        img.Save(direc_imm & "\" & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Png)
+                        img.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & contafile + 1 & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Png)
                 End Select
                 conta_file()
                 'update della picturebox e chiusura del form
@@ -1250,6 +1250,7 @@ oe:
 
         Form1.Hide() ' Devo nasconderla perchè il tempo di aprire la cartella
         'è appena oppenibile e lo scorrimento non è perfetto
+        Form1.Timer1.Enabled = True
         controlla_totcat()
     End Sub
 
@@ -1312,7 +1313,7 @@ oe:
         End If
 
         Form1.imm.Image = Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
-        Form1.imm.Image.Save(direc_imm & "\" & Form3.TextBox11.Text & (contafile + 1) & Form3.TextBox12.Text & estenz, System.Drawing.Imaging.ImageFormat.Jpeg)
+        Form1.imm.Image.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & (contafile + 1) & Form3.TextBox12.Text & estenz, formato_immagine())
 
         Exit Sub
 errorsal:
@@ -1327,6 +1328,14 @@ errore_avviso:
         End If
 
     End Sub
+
+    Public Function formato_immagine() As Imaging.ImageFormat
+        'formato scelto con i radiobutton, come in salva_schermo
+        If Form3.RadioButton9.Checked = True Then Return Imaging.ImageFormat.Bmp
+        If Form3.RadioButton5.Checked = True Then Return Imaging.ImageFormat.Tiff
+        If Form3.RadioButton6.Checked = True Then Return Imaging.ImageFormat.Png
+        Return Imaging.ImageFormat.Jpeg
+    End Function
 
     Public Sub conta_file()
 
@@ -1886,7 +1895,7 @@ s_no:
         Form7.Label5.Text = (contafile + 1) & Form3.TextBox12.Text & estenz
         Form7.Label10.Text = direc_imm + "\" + Form3.TextBox11.Text
         'prima fa l'update e poi mette nella clipboard
-        My.Computer.Clipboard.SetImage(Drawing.Image.FromFile(direc_imm + "\" + Form3.TextBox11.Text & (contafile + 1) & Form3.TextBox12.Text & estenz))
+        My.Computer.Clipboard.SetImage(Drawing.Image.FromFile(direc_imm + IO.Path.DirectorySeparatorChar + Form3.TextBox11.Text & (contafile + 1) & Form3.TextBox12.Text & estenz))
         Form7.imm.Image = Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
         Form7.ridim.Visible = False
         Form7.ridim.Top = Form7.PictureBox1.Top
@@ -1935,9 +1944,9 @@ s_no:
 
         Form10.imm.Image = Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
         Form10.ridim.Visible = False
-        Form10.ridim.Top = Form7.PictureBox1.Top
+        Form10.ridim.Top = Form10.PictureBox1.Top
         Form10.ridim.Left = Form10.PictureBox1.Left
-        Form10.ridim.Width = Form7.imm.Width
+        Form10.ridim.Width = Form10.imm.Width
         Form10.ridim.Height = Form10.imm.Height
         cx = Form10.PictureBox1.Width
         cy = Form10.PictureBox1.Height
@@ -2289,7 +2298,7 @@ s_no:
 
             Case 1
                 Form6.PictureBox2.Image = Form3.PictureBox17.Image
-                Form3.RadioButton3.Checked = True
+                Form3.RadioButton7.Checked = True
             Case 2
                 Form6.PictureBox2.Image = Form3.PictureBox18.Image
                 Form3.RadioButton8.Checked = True
@@ -2521,8 +2530,8 @@ chk_1:
                 Else
                     Cpic.ApriCartellaImmaginiToolStripMenuItem.Enabled = True
                 End If
+                Exit Sub
             End If
-            Exit Sub
         End If
 
 chk_2:

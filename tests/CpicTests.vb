@@ -1,0 +1,72 @@
+Public Class CpicTests
+
+    <Fact>
+    Public Sub AvvioInDemoContaPoiPermetteLaCattura()
+        Dim inizio As Date = Now
+        Avvia()
+        Assert.Equal(1, dimver)
+        Assert.False(F.Cpic.Enabled)
+        Assert.Equal(0, avvst)
+        Assert.StartsWith("Versione demo (", F.Cpic.Label38.Text)
+        Attendi(Function() avvst = 1)
+        Assert.True(Now - inizio >= TimeSpan.FromSeconds(9))
+        Assert.Equal("Versione demo (0)", F.Cpic.Label38.Text)
+        Assert.True(F.Cpic.Enabled)
+        ' Senza cartella di lavoro Avvia resta spento e si aprono le impostazioni
+        Assert.False(F.Cpic.Button1.Enabled)
+        Assert.True(F.Form3.Visible)
+        Assert.Equal("Disattiva Cpic", F.Cpic.DisattivaToolStripMenuItem.Text)
+        Assert.Equal("Avvia", toolTip1.GetToolTip(F.Cpic.Button1))
+    End Sub
+
+    <Fact>
+    Public Sub LaPasswordProteggeImpostazioniECartella()
+        AvviaConCartella(Sub()
+                             F.Form3.TextBox13.Text = "segreta"
+                             Assert.True(F.Form3.CheckBox14.Enabled)
+                             F.Form3.CheckBox14.Checked = True
+                             F.Form3.TextBox13.Text = ""
+                             Assert.False(F.Form3.CheckBox14.Checked)
+                             Assert.False(F.Form3.CheckBox14.Enabled)
+                             F.Form3.TextBox13.Text = "segreta"
+                             F.Form3.CheckBox14.Checked = True
+                         End Sub)
+        Assert.Equal(1, prot)
+        Assert.Same(F.Cpic.PictureBox3.Image, F.Cpic.PictureBox24.Image)
+
+        F.Cpic.ToolStripMenuItem1.PerformClick()
+        Assert.True(F.Form9.Visible)
+        Assert.False(F.Form3.Visible)
+        Assert.False(F.Cpic.Enabled)
+        Assert.False(F.Form1.Timer1.Enabled)
+        F.Form9.TextBox13.Text = "sbagliata"
+        Assert.False(F.Form9.Button1.Enabled)
+        F.Form9.TextBox13.Text = "segreta"
+        F.Form9.Button1.PerformClick()
+        Assert.True(F.Cpic.Enabled)
+        Assert.True(F.Form1.Timer1.Enabled)
+
+        F.Cpic.ToolStripMenuItem1.PerformClick()
+        Assert.True(F.Form3.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub DisattivaFermaLaCatturaEApreLaCartella()
+        Dim cartella As String = AvviaConCartella()
+        Dim elenco As String = IO.Path.Combine(Casa, "cpic-explorer.txt")
+        F.Cpic.Button4.PerformClick()
+        Attendi(Function() IO.File.Exists(elenco) AndAlso IO.File.ReadAllText(elenco).Contains(cartella))
+
+        F.Cpic.DisattivaToolStripMenuItem.PerformClick()
+        Assert.Equal(0, cpic_attivo)
+        Assert.Equal("Attiva Cpic", F.Cpic.DisattivaToolStripMenuItem.Text)
+        Riduci()
+        Copia(Immagine(Color.Red))
+        Pausa(1500)
+        Assert.Empty(IO.Directory.GetFiles(cartella))
+
+        F.Cpic.DisattivaToolStripMenuItem.PerformClick()
+        Assert.Equal("Disattiva Cpic", F.Cpic.DisattivaToolStripMenuItem.Text)
+        Attendi(Function() IO.Directory.GetFiles(cartella).Length = 1)
+    End Sub
+End Class
