@@ -14,6 +14,11 @@ Public Class Form6
     End Sub
 
     
+    Private Sub Form6_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        ' L'icona resta sul desktop anche se il window manager la riduce insieme a Cpic
+        If Visible And WindowState = FormWindowState.Minimized Then WindowState = FormWindowState.Normal
+    End Sub
+
     Private Sub Form6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
 
     End Sub

@@ -1,0 +1,53 @@
+Public Class SchermoTests
+
+    <Fact>
+    Public Sub IconaSpostaCatturaLoSchermoECambiaModo()
+        Dim cartella As String = AvviaConCartella(Sub() F.Form3.CheckBox9.Checked = True)
+        Pausa(1000)
+        Riduci()
+        Attendi(Function() F.Form6.Visible And F.Form6.WindowState = FormWindowState.Normal)
+        Pausa(1000)
+        Esegui("xdotool", "mousemove 10 10 mousedown 1 mousemove 60 60 mousemove 110 90 mouseup 1")
+        Attendi(Function() f6x > 50)
+        Pausa(300)
+        Esegui("xdotool", "click 3")
+        Attendi(Function() IO.Directory.GetFiles(cartella).Length = 1)
+        Using b As New Bitmap(IO.Path.Combine(cartella, "1.jpg"))
+            Assert.Equal(Screen.PrimaryScreen.Bounds.Size, b.Size)
+        End Using
+        Assert.Equal(1, totcat)
+
+        Esegui("xdotool", "click --repeat 2 1")
+        Attendi(Function() F.Form3.RadioButton8.Checked)
+        Assert.Equal(2, cattura_cosa)
+        Assert.Same(F.Form3.PictureBox18.Image, F.Form6.PictureBox2.Image)
+    End Sub
+
+    <Fact>
+    Public Sub ParteDelloSchermoSalvaIPixelSottoLaCornice()
+        Dim cartella As String = AvviaConCartella(Sub()
+                                                      F.Form3.CheckBox9.Checked = True
+                                                      F.Form3.RadioButton8.Checked = True
+                                                      F.Form3.RadioButton6.Checked = True
+                                                  End Sub)
+        Pausa(1000)
+        Riduci()
+        Attendi(Function() F.Form6.Visible And F.Form6.WindowState = FormWindowState.Normal)
+        Esegui("xsetroot", "-solid #3060c0")
+        Pausa(1000)
+        Esegui("xdotool", "mousemove 10 10 click 3")
+        Attendi(Function() F.Form8.Visible)
+        Pausa(500)
+        Dim centro As Point = F.Form8.PointToScreen(New Point(150, 150))
+        Esegui("xdotool", "mousemove " & centro.X & " " & centro.Y & " click 3")
+        Attendi(Function() IO.Directory.GetFiles(cartella).Length = 1)
+        Dim file As String = IO.Path.Combine(cartella, "1.png")
+        Using b As New Bitmap(file)
+            Assert.Equal(New Size(300, 300), b.Size)
+        End Using
+        Assert.Equal(&H3060C0, Colore(file, 150, 150))
+        Assert.False(F.Form8.Visible)
+        Assert.True(F.Form6.Visible)
+        Assert.True(F.Cpic.Enabled)
+    End Sub
+End Class
