@@ -1880,7 +1880,7 @@ s_no:
             Form7.ridim1.Height = Form7.PictureBox1.Height
         End If
 
-        If Form7.ridim.Width < Form7.PictureBox2.Width Then
+        If Form7.ridim1.Width < Form7.PictureBox2.Width Then
             Form7.ridim1.Top = Form7.PictureBox2.Top
             Form7.ridim1.Left = Form7.PictureBox2.Left + (Form7.PictureBox2.Width - Form7.ridim1.Width) / 2
         End If
