@@ -1652,7 +1652,7 @@ Partial Class Form3
         Me.PictureBox2.BackColor = System.Drawing.SystemColors.Control
         Me.PictureBox2.Location = New System.Drawing.Point(0, 377)
         Me.PictureBox2.Name = "PictureBox2"
-        Me.PictureBox2.Size = New System.Drawing.Size(520, 51)
+        Me.PictureBox2.Size = New System.Drawing.Size(520, 79)
         Me.PictureBox2.TabIndex = 139
         Me.PictureBox2.TabStop = False
         '
@@ -1664,7 +1664,7 @@ Partial Class Form3
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(520, 428)
+        Me.ClientSize = New System.Drawing.Size(520, 456)
         Me.ControlBox = False
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.PictureBox1)

@@ -5,6 +5,7 @@
 #include <X11/Xutil.h>
 #include <stdint.h>
 #include <stdlib.h>
+#include <unistd.h>
 
 typedef int GpStatus;
 GpStatus GdipReleaseDC(void *graphics, void *hdc);
@@ -18,6 +19,8 @@ GpStatus GdipDisposeImage(void *image);
 void *GetDC(void *hwnd)
 {
     (void)hwnd;
+    /* a window that was just hidden leaves the screen once the window manager unmaps its frame */
+    usleep(200000);
     return XOpenDisplay(NULL);
 }
 

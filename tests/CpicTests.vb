@@ -20,6 +20,22 @@ Public Class CpicTests
     End Sub
 
     <Fact>
+    Public Sub RiavvioInDemoRestituisceIPulsanti()
+        ' Impostazioni salvate da un avvio precedente
+        cart_lav()
+        F.Form3.TextBox1.Text = Casa
+        salva_impostazioni()
+        F.Form3 = Nothing
+        Avvia()
+        Assert.False(F.Cpic.Button1.Enabled)
+        Attendi(Function() avvst = 1)
+        Assert.True(F.Cpic.Button1.Enabled)
+        Assert.True(F.Cpic.Button3.Enabled)
+        Assert.True(F.Cpic.Button4.Enabled)
+        Assert.False(F.Form3.Visible)
+    End Sub
+
+    <Fact>
     Public Sub LaPasswordProteggeImpostazioniECartella()
         AvviaConCartella(Sub()
                              F.Form3.TextBox13.Text = "segreta"
