@@ -139,7 +139,6 @@ Partial Class Form1
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TopMost = True
-        Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
         CType(Me.Corn, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ridim, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.imm, System.ComponentModel.ISupportInitialize).EndInit()

@@ -24,8 +24,8 @@ Public Class Form1
             Cpic.Enabled = True
         End If
 
-        ' When dimver is 1 and totcat is above mmisp, no more pictures are captured.
-        If dimver = 1 And totcat > mmisp Then Exit Sub
+        ' When dimver is 1 and totcat has reached mmisp, no more pictures are captured.
+        If dimver = 1 And totcat >= mmisp Then Exit Sub
 
         ' Capture only happens while Cpic is minimized.
         If Cpic.WindowState = FormWindowState.Normal Then Exit Sub
@@ -51,8 +51,9 @@ Public Class Form1
             If Form3.CheckBox15.Checked = True And Form7.Visible = False Then
                 Timer1.Enabled = False
                 ridimenziona_controllo_immagini()
-                Form10.Visible = True
                 controlla_totcat()
+                ' Dopo il conteggio: finite le catture della demo la finestra non si apre
+                Form10.Visible = Not (dimver = 1 And totcat >= mmisp)
                 Exit Sub
             End If
             ' cambio dimensione form1
@@ -116,8 +117,8 @@ Public Class Form1
 
             conta_file()
             My.Computer.Clipboard.Clear()
-            ' Polling stops while the preview is shown; the fade-out in Timer4 and the hide in
-            ' Timer5 turn it back on.
+            ' Polling stops while the preview is shown; the fade-out in Timer4, the hide in
+            ' Timer5, esci_schermo_intero and chiudi_scorri turn it back on.
             Timer1.Enabled = False
 
             ' This check and the two below are tried in turn; the first that matches shows its

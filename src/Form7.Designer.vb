@@ -223,7 +223,7 @@ Partial Class Form7
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(232, 380)
+        Me.Button1.Location = New System.Drawing.Point(232, 348)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(100, 27)
         Me.Button1.TabIndex = 18
@@ -232,7 +232,7 @@ Partial Class Form7
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(342, 380)
+        Me.Button2.Location = New System.Drawing.Point(342, 348)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(100, 27)
         Me.Button2.TabIndex = 19

@@ -46,7 +46,8 @@ Public Class Form8
     End Sub
 
     Private Sub chiudi()
-        Form6.Visible = True
+        ' Finite le catture della demo l'icona resta nascosta, come la lascia controlla_totcat
+        Form6.Visible = Not (dimver = 1 And totcat >= mmisp)
         Cpic.Enabled = True
     End Sub
 End Class

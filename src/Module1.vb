@@ -633,6 +633,8 @@ mostra_nd:
             Form6.Visible = False
             Form8.Visible = False
             Form7.Visible = False
+            Form10.Visible = False
+            Cpic.Enabled = True
             Cpic.Button1.Enabled = False
             Cpic.Button3.Enabled = False
             Cpic.Button4.Enabled = False
@@ -1313,6 +1315,7 @@ oe:
         End If
 
         Form1.imm.Image = Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
+        Form1.imm.Size = Form1.imm.Image.Size ' Mono: nascosta, AutoSize non la ridimensiona
         Form1.imm.Image.Save(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & (contafile + 1) & Form3.TextBox12.Text & estenz, formato_immagine())
 
         Exit Sub
@@ -1851,6 +1854,7 @@ s_no:
         Form7.ridim1.Image = Nothing
 
         Form7.imm.Image = Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
+        Form7.imm.Size = Form7.imm.Image.Size ' Mono: nascosta, AutoSize non la ridimensiona
         Form7.Label6.Text = (contafile + 1) & Form3.TextBox12.Text & estenz
         Form7.Label11.Text = direc_imm + "\" + Form3.TextBox11.Text
         Form7.ridim1.Visible = False
@@ -1897,6 +1901,7 @@ s_no:
         'prima fa l'update e poi mette nella clipboard
         My.Computer.Clipboard.SetImage(Drawing.Image.FromFile(direc_imm + IO.Path.DirectorySeparatorChar + Form3.TextBox11.Text & (contafile + 1) & Form3.TextBox12.Text & estenz))
         Form7.imm.Image = Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
+        Form7.imm.Size = Form7.imm.Image.Size ' Mono: nascosta, AutoSize non la ridimensiona
         Form7.ridim.Visible = False
         Form7.ridim.Top = Form7.PictureBox1.Top
         Form7.ridim.Left = Form7.PictureBox1.Left
@@ -1943,6 +1948,7 @@ s_no:
     Public Sub ridimenziona_controllo_immagini() 'Ridimensiona l'immagine dentro form10
 
         Form10.imm.Image = Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
+        Form10.imm.Size = Form10.imm.Image.Size ' Mono: nascosta, AutoSize non la ridimensiona
         Form10.ridim.Visible = False
         Form10.ridim.Top = Form10.PictureBox1.Top
         Form10.ridim.Left = Form10.PictureBox1.Left

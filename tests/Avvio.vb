@@ -89,4 +89,11 @@ Module Avvio
             Return b.GetPixel(x, y).ToArgb() And &HFFFFFF
         End Using
     End Function
+
+    Function ColoreSchermo(ByVal x As Integer, ByVal y As Integer) As Integer
+        Using b As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(b)
+            g.CopyFromScreen(x, y, 0, 0, New Size(1, 1))
+            Return b.GetPixel(0, 0).ToArgb() And &HFFFFFF
+        End Using
+    End Function
 End Module

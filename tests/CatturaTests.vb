@@ -8,11 +8,13 @@ Public Class CatturaTests
                                                       F.Form3.RadioButton6.Checked = True
                                                   End Sub)
         Riduci()
-        Copia(Immagine(Color.Blue))
+        Copia(Immagine(Color.Blue, 200, 120))
         Dim file As String = IO.Path.Combine(cartella, "prima1dopo.png")
         Attendi(Function() IO.File.Exists(file))
-        ' Anteprima in trasparenza, poi la cattura riprende
+        ' Anteprima in trasparenza, mostrata e nelle proporzioni dell'immagine, poi la cattura riprende
         Attendi(Function() F.Form1.Visible)
+        Attendi(Function() ColoreSchermo(F.Form1.Left + F.Form1.Width \ 2, F.Form1.Top + F.Form1.Height \ 2) = &HFF)
+        Assert.InRange(F.Form1.ridim.Width * 120 / F.Form1.ridim.Height, 195, 205)
         Attendi(Function() F.Form1.Visible = False And F.Form1.Timer1.Enabled)
         Assert.False(AppuntiConImmagine())
         Assert.Equal(New Byte() {&H89, &H50, &H4E, &H47}, IO.File.ReadAllBytes(file).Take(4).ToArray())
@@ -111,5 +113,37 @@ Public Class CatturaTests
         F.Form10.Button2.PerformClick()
         Assert.False(AppuntiConImmagine())
         Assert.True(F.Form1.Timer1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ImmaginiIdenticheNonSuperanoLeCattureDellaDemo()
+        Dim cartella As String = AvviaConCartella(Sub()
+                                                      F.Form3.CheckBox15.Checked = True
+                                                      F.Form3.CheckBox9.Checked = True
+                                                      F.Form3.TextBox13.Text = "segreta"
+                                                      F.Form3.CheckBox14.Checked = True
+                                                  End Sub)
+        Riduci()
+        Copia(Immagine(Color.Red))
+        Attendi(Function() F.Form10.Visible)
+        F.Form10.Button2.PerformClick()
+        Copia(Immagine(Color.Green))
+        Attendi(Function() totcat = 2)
+        Assert.False(F.Form10.Visible)
+        Assert.False(F.Form6.Visible)
+        Assert.True(F.Cpic.Enabled)
+        Assert.Equal("Catture esaurite", F.Cpic.Label38.Text)
+        Assert.True(F.Cpic.Button2.Enabled)
+        Assert.False(F.Cpic.Button1.Enabled)
+
+        ' La password annullata dalla system tray riaccende il controllo degli appunti: nessuna terza cattura
+        F.Cpic.ToolStripMenuItem1.PerformClick()
+        F.Form9.Button2.PerformClick()
+        Assert.True(F.Form1.Timer1.Enabled)
+        Pausa(500)
+        F.Cpic.WindowState = FormWindowState.Minimized
+        Copia(Immagine(Color.Blue))
+        Pausa(1500)
+        Assert.Equal(2, IO.Directory.GetFiles(cartella).Length)
     End Sub
 End Class

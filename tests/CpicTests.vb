@@ -36,6 +36,30 @@ Public Class CpicTests
     End Sub
 
     <Fact>
+    Public Sub ConIconaNellaSystemTrayAvviaRispondeAlClic()
+        cart_lav()
+        F.Form3.TextBox1.Text = Casa
+        F.Form3.CheckBox16.Checked = True
+        salva_impostazioni()
+        ' Il programma come lo avvia l'utente; finito il conto alla rovescia un clic su Avvia
+        Dim info As New ProcessStartInfo("mono", GetType(Global.CPic.Cpic).Assembly.Location)
+        info.UseShellExecute = False
+        Using programma As Process = Process.Start(info)
+            Try
+                Esegui("xdotool", "search --sync --onlyvisible --name ^CPic$")
+                Pausa(12000)
+                Dim finestra As String = Esegui("xdotool", "search --onlyvisible --name ^CPic$").Trim()
+                Esegui("xdotool", "mousemove --window " & finestra & " " & (F.Cpic.Button1.Left + 10) & " " & (F.Cpic.Button1.Top + 10) & " click 1")
+                Pausa(1000)
+                Copia(Immagine(Color.Red))
+                Attendi(Function() IO.Directory.GetFiles(Casa, "*.jpg").Length = 1)
+            Finally
+                programma.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LaPasswordProteggeImpostazioniECartella()
         AvviaConCartella(Sub()
                              F.Form3.TextBox13.Text = "segreta"

@@ -49,5 +49,16 @@ Public Class SchermoTests
         Assert.False(F.Form8.Visible)
         Assert.True(F.Form6.Visible)
         Assert.True(F.Cpic.Enabled)
+
+        ' Demo: la seconda cattura le esaurisce e l'icona sparisce
+        Pausa(500)
+        Esegui("xdotool", "mousemove 10 10 click 3")
+        Attendi(Function() F.Form8.Visible)
+        Pausa(500)
+        Esegui("xdotool", "mousemove " & centro.X & " " & centro.Y & " click 3")
+        Attendi(Function() IO.Directory.GetFiles(cartella).Length = 2)
+        Pausa(500)
+        Assert.False(F.Form6.Visible)
+        Assert.Equal("Catture esaurite", F.Cpic.Label38.Text)
     End Sub
 End Class
