@@ -47,10 +47,13 @@ Public Class CpicTests
         Using programma As Process = Process.Start(info)
             Try
                 Esegui("xdotool", "search --sync --onlyvisible --name ^CPic$")
-                Pausa(12000)
-                Dim finestra As String = Esegui("xdotool", "search --onlyvisible --name ^CPic$").Trim()
-                Esegui("xdotool", "mousemove --window " & finestra & " " & (F.Cpic.Button1.Left + 10) & " " & (F.Cpic.Button1.Top + 10) & " click 1")
-                Pausa(1000)
+                Attendi(Function()
+                            Dim finestra As String = Esegui("xdotool", "search --onlyvisible --name ^CPic$").Trim()
+                            If finestra = "" Then Return True
+                            Esegui("xdotool", "mousemove --window " & finestra & " " & (F.Cpic.Button1.Left + 10) & " " & (F.Cpic.Button1.Top + 10) & " click 1")
+                            Pausa(1000)
+                            Return False
+                        End Function, 30)
                 Copia(Immagine(Color.Red))
                 Attendi(Function() IO.Directory.GetFiles(Casa, "*.jpg").Length = 1)
             Finally
