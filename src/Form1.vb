@@ -106,7 +106,8 @@ Public Class Form1
 
 
                     Cpic.Enabled = True
-                    controlla_totcat()
+                    ' Con Form7 aperta conta solo Sovrascrivi
+                    If Form7.Visible = False Then controlla_totcat()
                     Exit Sub
                 End If
 

@@ -62,7 +62,19 @@ Public Class CatturaTests
 
     <Fact>
     Public Sub NomeEsistenteMantieniOppureSovrascrivi()
-        Dim cartella As String = AvviaConCartella(Sub() F.Form3.RadioButton6.Checked = True)
+        NomeEsistente(True)
+    End Sub
+
+    <Fact>
+    Public Sub NomeEsistenteSenzaAnteprimaContaSoloSovrascrivi()
+        NomeEsistente(False)
+    End Sub
+
+    Private Sub NomeEsistente(ByVal anteprima As Boolean)
+        Dim cartella As String = AvviaConCartella(Sub()
+                                                      F.Form3.RadioButton6.Checked = True
+                                                      F.Form3.CheckBox1.Checked = anteprima
+                                                  End Sub)
         Dim esistente As String = IO.Path.Combine(cartella, "2.png")
         Immagine(Color.Red).Save(esistente, Imaging.ImageFormat.Png)
         Riduci()
@@ -74,6 +86,7 @@ Public Class CatturaTests
         Assert.False(AppuntiConImmagine())
         Assert.True(F.Form1.Timer1.Enabled)
         Assert.Equal(&HFF0000, Colore(esistente, 1, 1))
+        Assert.Equal(0, totcat)
 
         Copia(Immagine(Color.Blue))
         Attendi(Function() F.Form7.Visible)
