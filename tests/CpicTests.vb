@@ -46,7 +46,8 @@ Public Class CpicTests
         info.UseShellExecute = False
         Using programma As Process = Process.Start(info)
             Try
-                Esegui("xdotool", "search --sync --onlyvisible --name ^CPic$")
+                ' Finito l'avvio: Mono ricrea la finestra di Cpic quando Timer3 cambia ShowInTaskbar
+                Esegui("xdotool", "search --sync --onlyvisible --name ""^Versione demo \(0\)$""")
                 Attendi(Function()
                             Dim finestra As String = Esegui("xdotool", "search --onlyvisible --name ^CPic$").Trim()
                             If finestra = "" Then Return True
