@@ -92,8 +92,6 @@ Public Class Form1
             If Form3.CheckBox1.Checked = False Then
                 ' NON VEDO il ridimensionamento, allora non controllo nemmeno radiobutton2
 
-                If Form3.RadioButton2.Checked = False Then
-
                     ' MOSTRA STRUTTURA DELLE DIRECTORY
                     If Form3.CheckBox8.Checked = True Then
                         open_folder()
@@ -109,7 +107,6 @@ Public Class Form1
                     ' Con Form7 aperta conta solo Sovrascrivi
                     If Form7.Visible = False Then controlla_totcat()
                     Exit Sub
-                End If
 
             End If
 
@@ -408,6 +405,7 @@ Public Class Form1
             Dim Ypos As Single = ridim.Top + 5
             Dim xpos As Single = ridim.Left + 5
             graphic.DrawString(mystring, font, Brushes.Red, xpos, Ypos)
+            font.Dispose()
 
         End If
 

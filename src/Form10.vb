@@ -18,8 +18,8 @@ Public Class Form10
         End If
 
         If annulla = 1 Then Exit Function
-        On Error Resume Next
-        ttr = 1
+        ' Un errore arriva al chiamante con ttr a 0: il file non conta come identico
+        ttr = 0
 
         Dim Result As CompareResult = CompareResult.ciCompareOk
 
@@ -54,6 +54,7 @@ Public Class Form10
             i += 1
         End While
 
+        If Result = CompareResult.ciCompareOk Then ttr = 1
         Return (Result)
     End Function
     Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -40,6 +40,7 @@ Public Class Form4
             ' Centres the counter: a width of 160 and text 40 wide give X = 80 - 20 = 60.
             Dim X As Single = ridim.Width / 2 - Font.Width / 2
             Disegna.DrawString(testo, myFont, Brushes.Red, X, Y)
+            myFont.Dispose()
 
         End If
 

@@ -262,10 +262,10 @@ Public Class Form6
 
                             Cpic.Enabled = False
 
+                            Form8.StartPosition = FormStartPosition.CenterScreen
                             Form8.Width = 300
                             Form8.Height = 300
                             Form8.Visible = True
-                            Form8.StartPosition = FormStartPosition.CenterScreen
 
                             Form8.Opacity = Form3.ComboBox9.SelectedItem / 100
 

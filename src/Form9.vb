@@ -21,7 +21,8 @@ Public Class Form9
         provprot = 1
         Cpic.PictureBox24.Image = Cpic.PictureBox1.Image
         Cpic.Enabled = True
-        ' Hide keeps this instance and its typed text for the next time it is shown.
+        ' Hide keeps this instance, so the typed text is cleared: next time OK waits for the password.
+        Me.TextBox13.Text = ""
         Me.Hide()
         If Form3.CheckBox9.Checked = True Then
             Form6.Visible = True
@@ -33,6 +34,7 @@ Public Class Form9
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cpic.Enabled = True
+        Me.TextBox13.Text = ""
         Me.Hide()
         If Form3.CheckBox9.Checked = True Then
             Form6.Visible = True

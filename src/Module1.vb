@@ -377,6 +377,7 @@ Module Module1
         miaChiaveNew = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         'Accedo così
         If Len(miaChiaveNew.GetValue("CPic")) > 0 Then
+            miaChiaveNew.Close()
             Exit Sub
         End If
         nomeprog = "Cpic.exe"
@@ -394,6 +395,7 @@ Module Module1
 
         End Select
 
+        miaChiaveNew.Close()
         miaChiaveNew = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
 
         'Aggiungo finalmente(quando eseguito il programma compare nel registro)
@@ -656,10 +658,9 @@ mostra_nd:
 
             Form3.PictureBox20.BackColor = MyDialog.Color
             Form1.BackColor = MyDialog.Color
+            colcornice = ColorTranslator.ToWin32(MyDialog.Color)
 
         End If
-
-        colcornice = ColorTranslator.ToWin32(MyDialog.Color)
 
     End Sub
 
@@ -677,9 +678,9 @@ mostra_nd:
             Form3.PictureBox19.BackColor = MyDialog.Color
             Form8.BackColor = MyDialog.Color
             Form8.TransparencyKey = Color.WhiteSmoke
+            colcornice_tras = ColorTranslator.ToWin32(MyDialog.Color)
 
         End If
-        colcornice_tras = ColorTranslator.ToWin32(MyDialog.Color)
 
     End Sub
 
@@ -702,8 +703,10 @@ mostra_nd:
         Dim imageGraph As New Bitmap(prpos.Width, prpos.Height, Imaging.PixelFormat.Format32bppArgb)
         Dim screengraph As Graphics = Graphics.FromImage(imageGraph)
         screengraph.CopyFromScreen(New Point(prpos.X, prpos.Y), New Point(0, 0), prpos.Size, CopyPixelOperation.SourceCopy)
+        screengraph.Dispose()
 
         'copio lo schermo tutto in form6
+        If Form6.PictureBox1.Image IsNot Nothing Then Form6.PictureBox1.Image.Dispose()
         Form6.PictureBox1.Image = imageGraph 'carica l'immagine nel form temporaneo 6
 
         Select Case Form3.CheckBox10.Checked
@@ -722,7 +725,7 @@ mostra_nd:
                 sav.Filter = "Bitmap [BMP]|*.bmp|Joint Photographic Experts Group [JPEG]|*.jpg|Tagged Image File Format [TIFF]|*.tiff|Portable Network Graphics [PNG]|*.png"
                 Dim ccc As DialogResult = sav.ShowDialog()
                 If ccc = Windows.Forms.DialogResult.OK Then 'Conferma salvataggio del documento
-                    Form6.PictureBox1.Image.Save(sav.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
+                    Form6.PictureBox1.Image.Save(sav.FileName, Choose(sav.FilterIndex, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Tiff, Imaging.ImageFormat.Png))
                     Form6.Enabled = True
                     If Form3.CheckBox12.Checked = True Then 'Apri cartella immagini dopo la cattura
                         open_folder()
@@ -767,6 +770,7 @@ mostra_nd:
 
                 conta_file()
 
+                Form6.PictureBox1.Image.Dispose()
                 Form6.PictureBox1.Image = Nothing
 
                 Form6.Visible = True
@@ -834,7 +838,7 @@ sa_avviso:
                 If ccc = Windows.Forms.DialogResult.OK Then 'Conferma salvataggio del documento
                     controlla_totcat()
                     Form6.PictureBox1.Image = img
-                    Form6.PictureBox1.Image.Save(sav.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
+                    Form6.PictureBox1.Image.Save(sav.FileName, Choose(sav.FilterIndex, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Tiff, Imaging.ImageFormat.Png))
                     If Form3.CheckBox12.Checked = True Then 'Apri cartella immagini dopo la cattura
                         open_folder()
                     End If
@@ -1881,7 +1885,7 @@ s_no:
 
         If cx / ix = cy / iy Then
             Form7.ridim1.Width = Form7.PictureBox2.Width
-            Form7.ridim1.Height = Form7.PictureBox1.Height
+            Form7.ridim1.Height = Form7.PictureBox2.Height
         End If
 
         If Form7.ridim1.Width < Form7.PictureBox2.Width Then

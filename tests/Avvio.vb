@@ -71,6 +71,13 @@ Module Avvio
         End Using
     End Function
 
+    ' La finestra di salvataggio è modale: la compila un altro programma, col nome e il tipo del filtro
+    Sub SalvaConNome(ByVal file As String, ByVal tipo As Integer)
+        Dim tasti As String = "Tab" & Replace(Space(tipo - 1), " ", " Down") & " Return"
+        Process.Start("bash", "-c ""xdotool search --sync --onlyvisible --name '^Salva immagine dello schermo$' windowactivate --sync; " & _
+                      "xdotool type '" & file & "'; xdotool key --delay 300 " & tasti & """")
+    End Sub
+
     ' Copia un'immagine negli appunti di X da un altro programma (xclip)
     Sub Copia(ByVal immagine As Bitmap)
         Dim file As String = IO.Path.Combine(Casa, "copia.png")

@@ -32,6 +32,12 @@ Public Class CatturaTests
         Assert.False(F.Form1.Visible)
         Assert.True(IO.File.Exists(IO.Path.Combine(cartella, "1.jpg")))
         Assert.False(AppuntiConImmagine())
+        ' Senza anteprima la modalita a schermo intero non conta: la cattura continua
+        F.Form3.RadioButton2.Checked = True
+        Copia(Immagine(Color.Green))
+        Attendi(Function() totcat = 2)
+        Assert.False(F.Form4.Visible)
+        Assert.True(IO.File.Exists(IO.Path.Combine(cartella, "2.jpg")))
     End Sub
 
     <Fact>

@@ -85,8 +85,15 @@ Public Class CpicTests
         Assert.False(F.Form1.Timer1.Enabled)
         F.Form9.TextBox13.Text = "sbagliata"
         Assert.False(F.Form9.Button1.Enabled)
+        ' Digitata e annullata, la password non resta a chi riapre la finestra
+        F.Form9.TextBox13.Text = "segreta"
+        F.Form9.Button2.PerformClick()
+        F.Cpic.ToolStripMenuItem1.PerformClick()
+        Assert.True(F.Form9.Visible)
+        Assert.False(F.Form9.Button1.Enabled)
         F.Form9.TextBox13.Text = "segreta"
         F.Form9.Button1.PerformClick()
+        Assert.Equal("", F.Form9.TextBox13.Text)
         Assert.True(F.Cpic.Enabled)
         Assert.True(F.Form1.Timer1.Enabled)
 

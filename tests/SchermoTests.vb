@@ -24,6 +24,38 @@ Public Class SchermoTests
     End Sub
 
     <Fact>
+    Public Sub SenzaCartellaSalvaNelTipoSceltoNellaFinestra()
+        AvviaConCartella(Sub()
+                             F.Form3.CheckBox9.Checked = True
+                             F.Form3.CheckBox10.Checked = False
+                         End Sub)
+        Pausa(1000)
+        Riduci()
+        Attendi(Function() F.Form6.Visible And F.Form6.WindowState = FormWindowState.Normal)
+        Pausa(1000)
+        ' Tutto lo schermo, tipo JPEG (il secondo del filtro)
+        Dim intero As String = IO.Path.Combine(Casa, "intero")
+        SalvaConNome(intero, 2)
+        Esegui("xdotool", "mousemove 10 10 click 3")
+        Attendi(Function() IO.File.Exists(intero & ".jpg"))
+        Pausa(500)
+        Assert.Equal(New Byte() {&HFF, &HD8}, IO.File.ReadAllBytes(intero & ".jpg").Take(2).ToArray())
+
+        ' Parte dello schermo, tipo PNG (il quarto)
+        F.Form3.RadioButton8.Checked = True
+        Esegui("xdotool", "mousemove 10 10 click 3")
+        Attendi(Function() F.Form8.Visible)
+        Pausa(500)
+        Dim parte As String = IO.Path.Combine(Casa, "parte")
+        SalvaConNome(parte, 4)
+        Dim centro As Point = F.Form8.PointToScreen(New Point(150, 150))
+        Esegui("xdotool", "mousemove " & centro.X & " " & centro.Y & " click 3")
+        Attendi(Function() IO.File.Exists(parte & ".png"))
+        Pausa(500)
+        Assert.Equal(New Byte() {&H89, &H50}, IO.File.ReadAllBytes(parte & ".png").Take(2).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ParteDelloSchermoSalvaIPixelSottoLaCornice()
         Dim cartella As String = AvviaConCartella(Sub()
                                                       F.Form3.CheckBox9.Checked = True
