@@ -371,7 +371,7 @@ Module Module1
 
         On Error GoTo esci
         Dim nomeprog As String
-        Dim filedapart As Object
+        Dim filedapart As String
         'Leggo la chiave se esiste
         Dim miaChiaveNew As Microsoft.Win32.RegistryKey
         miaChiaveNew = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
@@ -501,7 +501,7 @@ esci:
             Form3.Label48.Text = "(" & con_bmp + con_jpg + con_tiff + con_png & " images)"
         End If
         Form3.Label52.Text = Format((hddd.TotalSize / 1024) / 1024 / 1024, "##0.00") + " GB"
-        Form3.Label53.Text = Format(Val(hddd.TotalSize / 1024 / 1024 / 1024) - Val(hddd.TotalFreeSpace / 1024 / 1024 / 1024), "#0.00") + " GB"
+        Form3.Label53.Text = Format(hddd.TotalSize / 1024 / 1024 / 1024 - hddd.TotalFreeSpace / 1024 / 1024 / 1024, "#0.00") + " GB"
 
         Form3.Label54.Text = Format((hddd.TotalFreeSpace / 1024) / 1024 / 1024, "##0.00") + " GB"
         If lingua_menu = 0 Then
@@ -723,8 +723,7 @@ mostra_nd:
                 End If
 
                 sav.Filter = "Bitmap [BMP]|*.bmp|Joint Photographic Experts Group [JPEG]|*.jpg|Tagged Image File Format [TIFF]|*.tiff|Portable Network Graphics [PNG]|*.png"
-                Dim ccc As DialogResult = sav.ShowDialog()
-                If ccc = Windows.Forms.DialogResult.OK Then 'Conferma salvataggio del documento
+                If sav.ShowDialog() = Windows.Forms.DialogResult.OK Then 'Conferma salvataggio del documento
                     Form6.PictureBox1.Image.Save(sav.FileName, Choose(sav.FilterIndex, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Tiff, Imaging.ImageFormat.Png))
                     Form6.Enabled = True
                     If Form3.CheckBox12.Checked = True Then 'Apri cartella immagini dopo la cattura
@@ -811,12 +810,12 @@ sa_avviso:
             Dim memoryDC As IntPtr
             desktopDC = GetDC(System.IntPtr.Zero)
             memoryDC = g.GetHdc()
-            BitBlt(memoryDC, 0, 0, Form8.Width, Form8.Height, desktopDC, Form8.Left, Form8.Top, &HCC0020)
+            BitBlt(memoryDC, 0, 0, Form8.Width, Form8.Height, desktopDC, Form8.Left, Form8.Top, CopyPixelOperation.SourceCopy)
             g.ReleaseHdc(memoryDC)
             ReleaseDC(IntPtr.Zero, desktopDC)
         Finally
             If Not (g Is Nothing) Then
-                CType(g, IDisposable).Dispose()
+                g.Dispose()
             End If
         End Try
 
@@ -834,8 +833,7 @@ sa_avviso:
                 End If
 
                 sav.Filter = "Bitmap [BMP]|*.bmp|Joint Photographic Experts Group [JPEG]|*.jpg|Tagged Image File Format [TIFF]|*.tiff|Portable Network Graphics [PNG]|*.png"
-                Dim ccc As DialogResult = sav.ShowDialog()
-                If ccc = Windows.Forms.DialogResult.OK Then 'Conferma salvataggio del documento
+                If sav.ShowDialog() = Windows.Forms.DialogResult.OK Then 'Conferma salvataggio del documento
                     controlla_totcat()
                     Form6.PictureBox1.Image = img
                     Form6.PictureBox1.Image.Save(sav.FileName, Choose(sav.FilterIndex, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Tiff, Imaging.ImageFormat.Png))
@@ -1052,7 +1050,6 @@ oe:
 
     Public Sub scorri()
         Dim k As Double
-        k = 1
         Select Case Form3.ComboBox4.SelectedItem
 
             Case "1"
@@ -1153,7 +1150,6 @@ oe:
 
     Public Sub chiudi_scorri()
         Dim k As Double
-        k = 1
         Select Case Form3.ComboBox5.SelectedItem
 
             Case "1"
@@ -1358,11 +1354,7 @@ errore_avviso:
         'Fine lettura file presenti tiff bmp png jpeg
         contafile = Bmp + Jpg + Tiff + Png 'gli aggiunge tutti al contafile
         '-------------------------ESTRATTO DALLA Cpic 1.11 -----------------------------------------------------
-        If contafile = 1 Then
-            Form10.ProgressBar1.Maximum = contafile
-        Else
-            Form10.ProgressBar1.Maximum = contafile
-        End If
+        Form10.ProgressBar1.Maximum = contafile
 
         Form10.ProgressBar1.Value = 0
         'get the total maximum files to read
@@ -2339,7 +2331,7 @@ s_no:
         triniz = Form3.TextBox3.Text
         trmax = Form3.TextBox4.Text
         trfin = Form3.TextBox5.Text
-        Form1.Timer2.Interval = Val(trmax)
+        Form1.Timer2.Interval = trmax
         Form1.Timer3.Interval = triniz
         Form1.Timer4.Interval = trfin
         Form1.Timer5.Interval = Form3.TextBox4.Text
@@ -2689,7 +2681,7 @@ errore_impo:
         triniz = Form3.TextBox3.Text
         trmax = Form3.TextBox4.Text
         trfin = Form3.TextBox5.Text
-        Form1.Timer2.Interval = Val(trmax)
+        Form1.Timer2.Interval = trmax
         Form1.Timer3.Interval = triniz
         Form1.Timer4.Interval = trfin
         Form1.Timer5.Interval = Form3.TextBox4.Text
