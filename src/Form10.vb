@@ -26,22 +26,19 @@ Public Class Form10
         If bmp1.Size <> bmp2.Size Then
             ttr = 0
             Return (CompareResult.ciSizeMismatch)
-            Exit Function
         End If
 
         'convert images to byte arrays
         Dim converter As New ImageConverter
-        Dim img1buff1 As Byte() = New Byte() {}
-        img1buff1 = CType(converter.ConvertTo(bmp1, img1buff1.GetType), Byte())
+        Dim img1buff As Byte() = CType(converter.ConvertTo(bmp1, GetType(Byte())), Byte())
 
-        Dim img1buff2 As Byte() = New Byte() {}
-        img1buff2 = CType(converter.ConvertTo(bmp2, img1buff2.GetType), Byte())
+        Dim img2buff As Byte() = CType(converter.ConvertTo(bmp2, GetType(Byte())), Byte())
         Dim dig1 As Byte()
         Dim dig2 As Byte()
         'hash both images
         Dim shaM As New SHA256Managed()
-        dig1 = shaM.ComputeHash(img1buff1)
-        dig2 = shaM.ComputeHash(img1buff2)
+        dig1 = shaM.ComputeHash(img1buff)
+        dig2 = shaM.ComputeHash(img2buff)
 
         'compare the hash
         Dim i As Integer = 0
@@ -173,7 +170,6 @@ aa:
                 Label2.Text = "(" & c & "/" & contafile & ")"
 
             Else
-ss:
                 ' Counts only while annulla is 0, so nothing is added once a cancel has been
                 ' requested.
                 If annulla < 1 Then
@@ -191,10 +187,6 @@ ss:
 
                 End If
             End If
-            GoTo dd
-sss:
-            Resume dd
-dd:
 
             ttr = 0
             Label2.Text = "(" & c & "/" & contafile & ")"
