@@ -14,7 +14,7 @@ Public Class Form1
 
         ' Any runtime error in this tick jumps to the handler at the end, which re-enables Cpic,
         ' so a failure part way through never leaves Cpic disabled.
-        On Error GoTo 3254
+        On Error GoTo errore
         ' While any preview timer runs or one of these forms is showing, Cpic stays disabled and
         ' the clipboard is not checked; Cpic comes back on once all of them are idle.
         If Timer2.Enabled = True Or Timer3.Enabled = True Or Timer4.Enabled = True Or Timer5.Enabled = True Or Timer6.Enabled = True Or Timer7.Enabled = True Or Timer8.Enabled = True Or Me.Visible = True Or Form4.Visible = True Or Form7.Visible = True Or Form10.Visible = True Then
@@ -249,10 +249,10 @@ Public Class Form1
 
         Exit Sub
 
-3254:
+errore:
         ' Resume clears the error state before Cpic is re-enabled.
-        Resume 3255
-3255:
+        Resume riabilita
+riabilita:
         Cpic.Enabled = True
 
     End Sub
@@ -401,7 +401,6 @@ Public Class Form1
         If Form3.CheckBox4.Checked = True Then
             Dim font As Font = New Font("Arial", 12, FontStyle.Regular)
             Dim graphic = e.Graphics
-            Dim stringSize As SizeF = graphic.MeasureString(mystring, font)
             Dim Ypos As Single = ridim.Top + 5
             Dim xpos As Single = ridim.Left + 5
             graphic.DrawString(mystring, font, Brushes.Red, xpos, Ypos)

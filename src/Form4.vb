@@ -35,10 +35,10 @@ Public Class Form4
             Dim myFont As New Font("Arial", 12, FontStyle.Regular)
             Dim Disegna As Graphics = e.Graphics
             Dim testo As String = contafile
-            Dim Font As SizeF = Disegna.MeasureString(testo, myFont)
+            Dim dimensione As SizeF = Disegna.MeasureString(testo, myFont)
             Dim Y As Single = ridim.Top + 5
             ' Centres the counter: a width of 160 and text 40 wide give X = 80 - 20 = 60.
-            Dim X As Single = ridim.Width / 2 - Font.Width / 2
+            Dim X As Single = ridim.Width / 2 - dimensione.Width / 2
             Disegna.DrawString(testo, myFont, Brushes.Red, X, Y)
             myFont.Dispose()
 
