@@ -158,8 +158,7 @@ Public Class Form1
                             Me.Show()
                             Me.Top = 1
                             Me.WindowState = FormWindowState.Normal  ' normale
-                            ' This places the form against the right edge with a 1 px margin; for
-                            ' example, a 1920 px screen and a 232 px form give Left = 1687.
+                            ' This places the form against the right edge with a 1 px margin.
                             Me.Left = My.Computer.Screen.Bounds.Width - Me.Width - 1
                             Timer3.Enabled = True
 

@@ -145,8 +145,7 @@ Public Class Form10
 
             ' A load or compare error jumps to aa with ttr still 0, so that file is not counted.
             On Error GoTo ee
-            ' The file name is the folder, prefix, number and suffix plus extension, e.g. prefix
-            ' "img", c = 3, no suffix, ".jpg" gives "img3.jpg".
+            ' The file name is the folder, prefix, number and suffix plus extension.
             imm2.Image = New Bitmap(direc_imm & IO.Path.DirectorySeparatorChar & Form3.TextBox11.Text & c & Form3.TextBox12.Text & estenz)
             imm2.Size = imm2.Image.Size ' Mono: nascosta, AutoSize non la ridimensiona
             ridimenziona_controllo_im_prev()

@@ -37,7 +37,7 @@ Public Class Form4
             Dim testo As String = contafile
             Dim dimensione As SizeF = Disegna.MeasureString(testo, myFont)
             Dim Y As Single = ridim.Top + 5
-            ' Centres the counter: a width of 160 and text 40 wide give X = 80 - 20 = 60.
+            ' Centres the counter.
             Dim X As Single = ridim.Width / 2 - dimensione.Width / 2
             Disegna.DrawString(testo, myFont, Brushes.Red, X, Y)
             myFont.Dispose()

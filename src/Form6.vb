@@ -152,8 +152,7 @@ Public Class Form6
                         in_mov = 1
 
                         ' x and y hold where the button was grabbed, so the grab point stays under
-                        ' the cursor. Grabbed at (10, 5) with the cursor at (500, 300), the button
-                        ' moves to (490, 295).
+                        ' the cursor.
                         Left = MousePosition.X - x
                         ' f6x and f6y keep the position that Form6_Activated restores.
                         f6x = Left
