@@ -28,7 +28,7 @@ Public Class Form8
             controllo_uscita_schermo_crop()
         ElseIf e.Button = MouseButtons.Left Or e.Button = MouseButtons.Right Then
             salva_schermo_crop()
-            ' Dopo una cattura nella cartella Form8 resta nascosta
+            ' Dopo una cattura nella cartella, o l'ultima della demo, Form8 resta nascosta
             If Visible = False Then chiudi()
         End If
     End Sub

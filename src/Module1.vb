@@ -736,7 +736,7 @@ mostra_nd:
                     Form6.Enabled = True
 
                 End If
-                Form6.Visible = True
+                Form6.Visible = Not (dimver = 1 And totcat >= mmisp)
             Case True 'Salva nella cartella di archiviazione  selezionato
 
                 conta_file()
@@ -841,7 +841,7 @@ sa_avviso:
                         open_folder()
                     End If
                 End If
-                Form8.Visible = True
+                Form8.Visible = Not (dimver = 1 And totcat >= mmisp)
             Case True 'Salva nella cartella di archiviazione  selezionato
                 controlla_totcat()
                 conta_file()

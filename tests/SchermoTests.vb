@@ -23,8 +23,8 @@ Public Class SchermoTests
         Assert.Same(F.Form3.PictureBox18.Image, F.Form6.PictureBox2.Image)
     End Sub
 
-    <Fact>
-    Public Sub SenzaCartellaSalvaNelTipoSceltoNellaFinestra()
+    ' Icona sul desktop senza la cartella: ogni cattura chiede il nome nella finestra di salvataggio
+    Private Sub AvviaIconaSenzaCartella()
         AvviaConCartella(Sub()
                              F.Form3.CheckBox9.Checked = True
                              F.Form3.CheckBox10.Checked = False
@@ -33,6 +33,11 @@ Public Class SchermoTests
         Riduci()
         Attendi(Function() F.Form6.Visible And F.Form6.WindowState = FormWindowState.Normal)
         Pausa(1000)
+    End Sub
+
+    <Fact>
+    Public Sub SenzaCartellaSalvaNelTipoSceltoNellaFinestra()
+        AvviaIconaSenzaCartella()
         ' Tutto lo schermo, tipo JPEG (il secondo del filtro)
         Dim intero As String = IO.Path.Combine(Casa, "intero")
         SalvaConNome(intero, 2)
@@ -53,6 +58,24 @@ Public Class SchermoTests
         Attendi(Function() IO.File.Exists(parte & ".png"))
         Pausa(500)
         Assert.Equal(New Byte() {&H89, &H50}, IO.File.ReadAllBytes(parte & ".png").Take(2).ToArray())
+        ' Demo: la seconda cattura le esaurisce, la cornice e l'icona restano nascoste
+        Assert.False(F.Form8.Visible)
+        Assert.False(F.Form6.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub SenzaCartellaLaSecondaCatturaDelloSchermoNascondeLIcona()
+        AvviaIconaSenzaCartella()
+        For Each nome As String In {"primo", "secondo"}
+            Dim file As String = IO.Path.Combine(Casa, nome)
+            SalvaConNome(file, 1)
+            Esegui("xdotool", "mousemove 10 10 click 3")
+            Attendi(Function() IO.File.Exists(file & ".bmp"))
+            Pausa(500)
+        Next
+        ' Demo: dopo la seconda cattura l'icona resta nascosta
+        Assert.False(F.Form6.Visible)
+        Assert.Equal("Catture esaurite", F.Cpic.Label38.Text)
     End Sub
 
     <Fact>
