@@ -1,12 +1,24 @@
 Public Class SchermoTests
 
-    <Fact>
-    Public Sub IconaSpostaCatturaLoSchermoECambiaModo()
-        Dim cartella As String = AvviaConCartella(Sub() F.Form3.CheckBox9.Checked = True)
+    ' Primo avvio con le impostazioni del test, poi la cattura avviata: l'icona è sul desktop
+    Private Function AvviaIcona(ByVal imposta As Action) As String
+        Dim cartella As String = AvviaConCartella(imposta)
         Pausa(1000)
         Riduci()
         Attendi(Function() F.Form6.Visible And F.Form6.WindowState = FormWindowState.Normal)
         Pausa(1000)
+        Return cartella
+    End Function
+
+    ' Icona sul desktop senza la cartella: ogni cattura chiede il nome nella finestra di salvataggio
+    Private Sub IconaSenzaCartella()
+        F.Form3.CheckBox9.Checked = True
+        F.Form3.CheckBox10.Checked = False
+    End Sub
+
+    <Fact>
+    Public Sub IconaSpostaCatturaLoSchermoECambiaModo()
+        Dim cartella As String = AvviaIcona(Sub() F.Form3.CheckBox9.Checked = True)
         Esegui("xdotool", "mousemove 10 10 mousedown 1 mousemove 60 60 mousemove 110 90 mouseup 1")
         Attendi(Function() f6x > 50)
         Pausa(300)
@@ -23,21 +35,9 @@ Public Class SchermoTests
         Assert.Same(F.Form3.PictureBox18.Image, F.Form6.PictureBox2.Image)
     End Sub
 
-    ' Icona sul desktop senza la cartella: ogni cattura chiede il nome nella finestra di salvataggio
-    Private Sub AvviaIconaSenzaCartella()
-        AvviaConCartella(Sub()
-                             F.Form3.CheckBox9.Checked = True
-                             F.Form3.CheckBox10.Checked = False
-                         End Sub)
-        Pausa(1000)
-        Riduci()
-        Attendi(Function() F.Form6.Visible And F.Form6.WindowState = FormWindowState.Normal)
-        Pausa(1000)
-    End Sub
-
     <Fact>
     Public Sub SenzaCartellaSalvaNelTipoSceltoNellaFinestra()
-        AvviaIconaSenzaCartella()
+        AvviaIcona(AddressOf IconaSenzaCartella)
         ' Tutto lo schermo, tipo JPEG (il secondo del filtro)
         Dim intero As String = IO.Path.Combine(Casa, "intero")
         SalvaConNome(intero, 2)
@@ -65,7 +65,7 @@ Public Class SchermoTests
 
     <Fact>
     Public Sub SenzaCartellaLaSecondaCatturaDelloSchermoNascondeLIcona()
-        AvviaIconaSenzaCartella()
+        AvviaIcona(AddressOf IconaSenzaCartella)
         For Each nome As String In {"primo", "secondo"}
             Dim file As String = IO.Path.Combine(Casa, nome)
             SalvaConNome(file, 1)
@@ -80,14 +80,11 @@ Public Class SchermoTests
 
     <Fact>
     Public Sub ParteDelloSchermoSalvaIPixelSottoLaCornice()
-        Dim cartella As String = AvviaConCartella(Sub()
-                                                      F.Form3.CheckBox9.Checked = True
-                                                      F.Form3.RadioButton8.Checked = True
-                                                      F.Form3.RadioButton6.Checked = True
-                                                  End Sub)
-        Pausa(1000)
-        Riduci()
-        Attendi(Function() F.Form6.Visible And F.Form6.WindowState = FormWindowState.Normal)
+        Dim cartella As String = AvviaIcona(Sub()
+                                                F.Form3.CheckBox9.Checked = True
+                                                F.Form3.RadioButton8.Checked = True
+                                                F.Form3.RadioButton6.Checked = True
+                                            End Sub)
         Esegui("xsetroot", "-solid #3060c0")
         Pausa(1000)
         Esegui("xdotool", "mousemove 10 10 click 3")
